@@ -1,0 +1,6 @@
+''' <summary>
+''' Прежнее имя списка изученности (кнопка "Аукционы" скрыта)
+''' </summary>
+Public Class frmАукционы
+    Inherits frmTaxation
+End Class

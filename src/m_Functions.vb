@@ -1,0 +1,234 @@
+''' <summary>
+''' Общие функции главной формы и форм ведения
+''' </summary>
+Module m_Functions
+
+    ''' <summary>
+    ''' Таблица по запросу; значения подставляются в маркеры ? по порядку
+    ''' </summary>
+    Public Function m_ВзятьТаблицу(ByVal strQuery As String, ByVal ParamArray values() As Object) As DataTable
+        Dim dt As New DataTable
+        Using conn = New OleDbConnection(String.Format(Параметры.strConnBD, Параметры.strBD))
+            conn.Open()
+            Dim comm As New OleDbCommand(strQuery, conn)
+            For Each value In values
+                comm.Parameters.AddWithValue("?", value)
+            Next
+            Using adapter = New OleDbDataAdapter(comm)
+                adapter.Fill(dt)
+            End Using
+        End Using
+        Return dt
+    End Function
+
+    ''' <summary>
+    ''' Выполнить запрос на изменение; значения подставляются в маркеры ? по порядку
+    ''' </summary>
+    Public Function m_ВыполнитьЗапрос(ByVal strQuery As String, ByVal ParamArray values() As Object) As Integer
+        Using conn = New OleDbConnection(String.Format(Параметры.strConnBD, Параметры.strBD))
+            conn.Open()
+            Dim comm As New OleDbCommand(strQuery, conn)
+            For Each value In values
+                comm.Parameters.AddWithValue("?", value)
+            Next
+            Return comm.ExecuteNonQuery()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Взять входные настройки (одна строка таблицы Настройки)
+    ''' </summary>
+    Public Function m_взятьВходНастройки() As Boolean
+        Try
+            Dim row As DataRow = m_ВзятьТаблицу("SELECT КодСубъектаРФ, КодЛесничества, Период, Год FROM Настройки;").Rows(0)
+            codeSub = row("КодСубъектаРФ").ToString
+            codeLes = row("КодЛесничества").ToString
+            codePeriod = row("Период").ToString
+            codeYear = row("Год").ToString
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Загрузить словари в общий DataSet
+    ''' </summary>
+    Public Function m_ВзятьСловари() As Boolean
+        Try
+            For Each nameTable In {"Словарь_Субъектов", "Словарь_Лесничеств", "Словарь_УчастковыхЛесничеств", "Словарь_Периодов", "Словарь_Годов"}
+                If ds.Tables.Contains(nameTable) Then ds.Tables.Remove(nameTable)
+                Dim dt As DataTable = m_ВзятьТаблицу("SELECT * FROM " & nameTable & ";")
+                dt.TableName = nameTable
+                ds.Tables.Add(dt)
+            Next
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Лесничества субъекта: столбец 0 - наименование, столбец 1 - код.
+    ''' При коде "00" - строка "Все лесничества" и все лесничества субъекта, иначе только заданное.
+    ''' </summary>
+    Public Function m_ТаблицаЛесничеств(ByVal cdSub As String, ByVal cdLes As String) As DataTable
+        Dim dt As New DataTable
+        dt.Columns.Add("НаименованиеЛесничества", GetType(String))
+        dt.Columns.Add("КодЛесничества", GetType(String))
+        If cdLes = "00" Then dt.Rows.Add("Все лесничества", "00")
+        For Each row As DataRow In ds.Tables("Словарь_Лесничеств").Select("КодСубъектаРФ='" & cdSub & "'", "КодЛесничества")
+            If cdLes = "00" Or cdLes = row("КодЛесничества").ToString Then
+                dt.Rows.Add(row("НаименованиеЛесничества"), row("КодЛесничества"))
+            End If
+        Next
+        Return dt
+    End Function
+
+    ''' <summary>
+    ''' Списки субъектов и лесничеств: mode 0 - заполнить оба и выбрать сохраненные коды,
+    ''' mode 1 - субъект сменился, обновить только лесничества
+    ''' </summary>
+    Public Sub m_обновитьСпискиСубЛесн(ByVal cmbSub As ComboBox, ByVal cmbLes As ComboBox, ByVal mode As Integer, ByVal n As Integer)
+        If mode = 0 Then
+            cmbSub.DisplayMember = "НаименованиеСубъекта"
+            cmbSub.ValueMember = "КодСубъектаРФ"
+            cmbSub.DataSource = ds.Tables("Словарь_Субъектов")
+            If codeSub <> "" Then cmbSub.SelectedValue = codeSub
+        End If
+        cmbLes.DisplayMember = "НаименованиеЛесничества"
+        cmbLes.ValueMember = "КодЛесничества"
+        cmbLes.DataSource = m_ТаблицаЛесничеств(If(cmbSub.SelectedValue, "").ToString, "00")
+        If mode = 0 Then
+            If codeLes <> "" Then cmbLes.SelectedValue = codeLes
+            cmbSub.Enabled = codeSub = ""
+            cmbLes.Enabled = codeSub = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Список из словаря с выбором сохраненного кода; пока код задан, список заблокирован
+    ''' </summary>
+    Private Sub m_ОбновитьСписок(ByVal cmb As ComboBox, ByVal nameTable As String, ByVal display As String, ByVal value As String, ByVal code As String)
+        cmb.DisplayMember = display
+        cmb.ValueMember = value
+        cmb.DataSource = ds.Tables(nameTable)
+        If code <> "" Then cmb.SelectedValue = code
+        cmb.Enabled = code = ""
+    End Sub
+
+    Public Sub m_ОбновитьСписокПериод(ByVal cmb As ComboBox)
+        m_ОбновитьСписок(cmb, "Словарь_Периодов", "НаименованиеПериода", "КодПериода", codePeriod)
+    End Sub
+
+    Public Sub m_ОбновитьСписокГод(ByVal cmb As ComboBox)
+        m_ОбновитьСписок(cmb, "Словарь_Годов", "Год", "Год", codeYear)
+    End Sub
+
+    ''' <summary>
+    ''' Доступность панелей главной формы
+    ''' </summary>
+    Public Sub m_ДоступнФормы(ByVal subjectSet As Boolean, ByVal periodSet As Boolean)
+        frmГлавная.panel_0_Период.Enabled = subjectSet
+        frmГлавная.panel_0_Год.Enabled = subjectSet
+        frmГлавная.panel_1_Ведение.Enabled = subjectSet And periodSet
+        frmГлавная.panel_2_ОбменДанными.Enabled = subjectSet And periodSet
+    End Sub
+
+    ''' <summary>
+    ''' Кнопка подтверждения: код задан - Tag "1", "Изменить"; иначе Tag "0", "Подтвердить"
+    ''' </summary>
+    Public Sub m_кнопкаСохрВход(ByVal btn As Button, ByVal code As String)
+        btn.Tag = IIf(code <> "", "1", "0")
+        btn.Text = IIf(code <> "", "Изменить", "Подтвердить")
+    End Sub
+
+    ''' <summary>
+    ''' Записать субъект и лесничество (save = False - очистить)
+    ''' </summary>
+    Public Sub ИзменитьВход(ByVal save As Boolean, ByVal codeSub As String, ByVal codeLes As String)
+        m_ВыполнитьЗапрос("UPDATE Настройки SET КодСубъектаРФ=?, КодЛесничества=?;", IIf(save, codeSub, ""), IIf(save, codeLes, ""))
+    End Sub
+
+    ''' <summary>
+    ''' Записать период или год (field - "Период" или "Год")
+    ''' </summary>
+    Public Sub ИзменитьПериодИлиГод(ByVal field As String, ByVal code As String)
+        m_ВыполнитьЗапрос("UPDATE Настройки SET " & field & "=?;", code)
+    End Sub
+
+    ''' <summary>
+    ''' Очистить субъект и лесничество; False - отказ или ошибка
+    ''' </summary>
+    Public Function m_ОчиститьВход(ByVal silent As Boolean) As Boolean
+        Try
+            If Not silent AndAlso MsgBox("Изменить субъект и лесничество? Все введенные данные будут удалены.", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Изменение настроек") = vbNo Then
+                Return False
+            End If
+            ИзменитьВход(False, "", "")
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Удалить все введенные данные
+    ''' </summary>
+    Public Sub m_ОчиститьВсеДанные()
+        m_ВыполнитьЗапрос("DELETE FROM Данные_18ГЛР_1_ПлощадьЛесничеств;")
+        m_ВыполнитьЗапрос("DELETE FROM Данные_18ГЛР_2_ОбъектыЛУ;")
+    End Sub
+
+    ''' <summary>
+    ''' Сохраненный год числом, 0 - год не задан
+    ''' </summary>
+    Public Function m_Год() As Integer
+        Return CInt(Val(codeYear))
+    End Function
+
+    ''' <summary>
+    ''' Коэффициенты года tmp_Год, 0 - нет в словаре
+    ''' </summary>
+    Public Sub m_ВзятьКоэффициенты()
+        Dim dt As DataTable = m_ВзятьТаблицу("SELECT Коэффициент1, Коэффициент2 FROM Словарь_Коэффициентов WHERE Год=?;", tmp_Год)
+        ratio1 = If(dt.Rows.Count > 0, CDbl(dt.Rows(0)("Коэффициент1")), 0)
+        ratio2 = If(dt.Rows.Count > 0, CDbl(dt.Rows(0)("Коэффициент2")), 0)
+    End Sub
+
+    ''' <summary>
+    ''' Убрать таблицы данных из общего DataSet (словари остаются);
+    ''' "ЧистПустАукц" - сначала удалить объекты без номера участка
+    ''' </summary>
+    Public Sub m_ПочиститьОбновить(ByVal mode As String)
+        If mode = "ЧистПустАукц" Then
+            m_ВыполнитьЗапрос("DELETE FROM Данные_18ГЛР_2_ОбъектыЛУ WHERE ЛеснойУчасток IS NULL OR ЛеснойУчасток='';")
+        End If
+        For Each dt In ds.Tables.Cast(Of DataTable).Where(Function(t) Not t.TableName.StartsWith("Словарь_")).ToList
+            ds.Tables.Remove(dt)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Список лесничеств на панели списка изученности
+    ''' </summary>
+    Public Sub m_ОбновлениеСписковСубЛеснTool(ByVal cmb As ToolStripComboBox, ByVal code As String)
+        cmb.ComboBox.DisplayMember = "НаименованиеЛесничества"
+        cmb.ComboBox.ValueMember = "КодЛесничества"
+        cmb.ComboBox.DataSource = m_ТаблицаЛесничеств(codeSub, codeLes)
+    End Sub
+
+    ''' <summary>
+    ''' Папка программы по Tag кнопки: создать при отсутствии и открыть; "" или текст ошибки
+    ''' </summary>
+    Public Function m_OpenFolder(ByVal tag As String) As String
+        Try
+            Dim folder As String = Application.StartupPath & "\" & {"АрхивыДляПересылки", "Загрузка", "Выходные документы"}(CInt(tag))
+            If Not Directory.Exists(folder) Then Directory.CreateDirectory(folder)
+            Process.Start(folder)
+            Return ""
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+    End Function
+End Module

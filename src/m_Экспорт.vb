@@ -1,0 +1,12 @@
+Module m_Экспорт
+    Public Sub n_УдалитьНулеваяПлощадь()
+    End Sub
+    Public Function m_ПроверкаНаДанные() As Boolean
+        Return False
+    End Function
+    Public Sub СоздатьПересФайл(ByVal nameSub As String, ByVal nameLes As String, ByVal namePeriod As String)
+    End Sub
+    Public Function m_ЗаполнитьКонтроль(ByVal b As Boolean) As String
+        Return ""
+    End Function
+End Module
