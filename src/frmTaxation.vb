@@ -103,7 +103,9 @@ Public Class frmTaxation
                     conn.Close()
                     With dtGrid
                         ' Clearing the columns first keeps the three button columns from being
-                        ' added a second time on every reload.
+                        ' added a second time on every reload. The current cell is left first: under
+                        ' Mono, clearing the columns while a button cell is current throws.
+                        dtGrid.CurrentCell = Nothing
                         dtGrid.Columns.Clear()
 
                         ' Each reload creates a new BindingSource, which drops any filter, so
