@@ -22,7 +22,7 @@ Public Class frmВводТаксации
     ''' </summary>
     Public Function m_Сохранить() As String
         Dim area As Double
-        If Not Double.TryParse(txt_Площадь.Text.Trim.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, area) Then
+        If Not m_Functions.m_ВзятьЧисло(txt_Площадь.Text, area) Then
             Return "Площадь должна быть числом!"
         End If
         Try

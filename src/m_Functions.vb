@@ -219,6 +219,44 @@ Module m_Functions
     End Sub
 
     ''' <summary>
+    ''' Число из текста (запятая или точка); False - не число
+    ''' </summary>
+    Public Function m_ВзятьЧисло(ByVal text As String, ByRef value As Double) As Boolean
+        Return Double.TryParse(text.Trim.Replace(",", "."), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, value)
+    End Function
+
+    ''' <summary>
+    ''' Лесничества в пределах настроек: площадь лесничества (DBNull - не введена),
+    ''' количество объектов ЛУ и их площадь
+    ''' </summary>
+    Public Function m_ПлощадиЛесничеств() As DataTable
+        Return m_ВзятьТаблицу("SELECT L.КодЛесничества, L.НаименованиеЛесничества, P.Площадь, " &
+                              "(SELECT COUNT(*) FROM Данные_18ГЛР_2_ОбъектыЛУ AS D WHERE D.КодСубъектаРФ = L.КодСубъектаРФ AND D.КодЛесничества = L.КодЛесничества) AS КоличествоОбъектов, " &
+                              "(SELECT SUM(D.Площадь) FROM Данные_18ГЛР_2_ОбъектыЛУ AS D WHERE D.КодСубъектаРФ = L.КодСубъектаРФ AND D.КодЛесничества = L.КодЛесничества) AS ПлощадьОбъектов " &
+                              "FROM Словарь_Лесничеств AS L LEFT JOIN Данные_18ГЛР_1_ПлощадьЛесничеств AS P ON (P.КодЛесничества = L.КодЛесничества) AND (P.КодСубъектаРФ = L.КодСубъектаРФ) " &
+                              "WHERE L.КодСубъектаРФ=? AND (?='00' OR L.КодЛесничества=?) ORDER BY L.КодЛесничества;",
+                              codeSub, codeLes, codeLes)
+    End Function
+
+    ''' <summary>
+    ''' Контроль площади: "" - пройден, иначе сообщение по каждому лесничеству, где площадь
+    ''' лесничества не введена или меньше суммы площадей его объектов ЛУ
+    ''' </summary>
+    Public Function m_ЗаполнитьКонтроль(ByVal b As Boolean) As String
+        Dim messages As New List(Of String)
+        For Each row As DataRow In m_ПлощадиЛесничеств().Rows
+            Dim sumObjects As Double = If(IsDBNull(row("ПлощадьОбъектов")), 0, CDbl(row("ПлощадьОбъектов")))
+            If IsDBNull(row("Площадь")) Then
+                messages.Add("Лесничество «" & row("НаименованиеЛесничества").ToString & "»: не введена площадь лесничества")
+            ElseIf sumObjects > CDbl(row("Площадь")) Then
+                messages.Add("Лесничество «" & row("НаименованиеЛесничества").ToString & "»: площадь объектов ЛУ (" & sumObjects &
+                             " га) больше площади лесничества (" & CDbl(row("Площадь")) & " га)")
+            End If
+        Next
+        Return String.Join(vbNewLine, messages)
+    End Function
+
+    ''' <summary>
     ''' Папка программы по Tag кнопки: создать при отсутствии и открыть; "" или текст ошибки
     ''' </summary>
     Public Function m_OpenFolder(ByVal tag As String) As String

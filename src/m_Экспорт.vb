@@ -6,7 +6,4 @@ Module m_Экспорт
     End Function
     Public Sub СоздатьПересФайл(ByVal nameSub As String, ByVal nameLes As String, ByVal namePeriod As String)
     End Sub
-    Public Function m_ЗаполнитьКонтроль(ByVal b As Boolean) As String
-        Return ""
-    End Function
 End Module
