@@ -2,8 +2,6 @@
 ' полными именами компилируются в программу и передают работу SQLite через Mono.Data.Sqlite.
 ' Файл базы данных из строки подключения (Data Source=...) создается при первом открытии из
 ' SQL-скрипта с тем же именем и расширением .sql, лежащего рядом с ним.
-Imports Mono.Data.Sqlite
-
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection

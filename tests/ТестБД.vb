@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
