@@ -257,6 +257,39 @@ Module m_Functions
     End Function
 
     ''' <summary>
+    ''' Удалить объекты ЛУ без площади или с нулевой площадью
+    ''' </summary>
+    Public Sub n_УдалитьНулеваяПлощадь()
+        m_ВыполнитьЗапрос("DELETE FROM Данные_18ГЛР_2_ОбъектыЛУ WHERE Площадь IS NULL OR Площадь=0;")
+    End Sub
+
+    ''' <summary>
+    ''' True - есть объекты ЛУ для транспортного файла
+    ''' </summary>
+    Public Function m_ПроверкаНаДанные() As Boolean
+        Return CInt(m_ВзятьТаблицу("SELECT COUNT(*) FROM Данные_18ГЛР_2_ОбъектыЛУ;").Rows(0)(0)) > 0
+    End Function
+
+    ''' <summary>
+    ''' Транспортный файл: обе таблицы данных в XML со схемой (fileEmptyData), упакованные в
+    ''' АрхивыДляПересылки\18-ГЛР_субъект_лесничество_период.zip
+    ''' </summary>
+    Public Sub СоздатьПересФайл(ByVal nameSub As String, ByVal nameLes As String, ByVal namePeriod As String)
+        Dim dsExport As New DataSet("Данные_18ГЛР")
+        For Each nameTable In {"Данные_18ГЛР_1_ПлощадьЛесничеств", "Данные_18ГЛР_2_ОбъектыЛУ"}
+            Dim dt As DataTable = m_ВзятьТаблицу("SELECT * FROM " & nameTable & ";")
+            dt.TableName = nameTable
+            dsExport.Tables.Add(dt)
+        Next
+        dsExport.WriteXml(fileEmptyData, XmlWriteMode.WriteSchema)
+        Dim fileZip As String = Application.StartupPath & "\АрхивыДляПересылки\18-ГЛР_" & nameSub & "_" & nameLes & "_" & namePeriod & ".zip"
+        If File.Exists(fileZip) Then File.Delete(fileZip)
+        Using zip = ZipFile.Open(fileZip, ZipArchiveMode.Create)
+            zip.CreateEntryFromFile(fileEmptyData, nameFileData)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Папка программы по Tag кнопки: создать при отсутствии и открыть; "" или текст ошибки
     ''' </summary>
     Public Function m_OpenFolder(ByVal tag As String) As String

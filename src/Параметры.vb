@@ -28,7 +28,8 @@ Module Параметры
     Public ratio1 As Double = 0
     Public ratio2 As Double = 0
     ' Временный файл данных, который пишет экспорт
-    Public fileEmptyData As String = Application.StartupPath & "\Данные_18ГЛР.xml"
+    Public Const nameFileData As String = "Данные_18ГЛР.xml"
+    Public fileEmptyData As String = Application.StartupPath & "\" & nameFileData
 
     ''' <summary>
     ''' Надпись об организации: текст из конструктора с номером версии вместо "XXX"

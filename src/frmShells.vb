@@ -1,3 +1,0 @@
-Public Class frmИмпорт
-    Inherits Form
-End Class
