@@ -10,11 +10,7 @@ Module m_Functions
         Dim dt As New DataTable
         Using conn = New OleDbConnection(String.Format(Параметры.strConnBD, Параметры.strBD))
             conn.Open()
-            Dim comm As New OleDbCommand(strQuery, conn)
-            For Each value In values
-                comm.Parameters.AddWithValue("?", value)
-            Next
-            Using adapter = New OleDbDataAdapter(comm)
+            Using adapter = New OleDbDataAdapter(m_Команда(conn, strQuery, values))
                 adapter.Fill(dt)
             End Using
         End Using
@@ -27,13 +23,32 @@ Module m_Functions
     Public Function m_ВыполнитьЗапрос(ByVal strQuery As String, ByVal ParamArray values() As Object) As Integer
         Using conn = New OleDbConnection(String.Format(Параметры.strConnBD, Параметры.strBD))
             conn.Open()
-            Dim comm As New OleDbCommand(strQuery, conn)
-            For Each value In values
-                comm.Parameters.AddWithValue("?", value)
-            Next
-            Return comm.ExecuteNonQuery()
+            Return m_Команда(conn, strQuery, values).ExecuteNonQuery()
         End Using
     End Function
+
+    ''' <summary>
+    ''' Команда с значениями для маркеров ? по порядку
+    ''' </summary>
+    Private Function m_Команда(ByVal conn As OleDbConnection, ByVal strQuery As String, ByVal values() As Object) As OleDbCommand
+        Dim comm As New OleDbCommand(strQuery, conn)
+        For Each value In values
+            comm.Parameters.AddWithValue("?", value)
+        Next
+        Return comm
+    End Function
+
+    ''' <summary>
+    ''' Таблицы базы в набор под своими именами; прежние таблицы с теми же именами заменяются
+    ''' </summary>
+    Private Sub m_ТаблицыВНабор(ByVal dsTo As DataSet, ByVal ParamArray names() As String)
+        For Each nameTable In names
+            If dsTo.Tables.Contains(nameTable) Then dsTo.Tables.Remove(nameTable)
+            Dim dt As DataTable = m_ВзятьТаблицу("SELECT * FROM " & nameTable & ";")
+            dt.TableName = nameTable
+            dsTo.Tables.Add(dt)
+        Next
+    End Sub
 
     ''' <summary>
     ''' Взять входные настройки (одна строка таблицы Настройки)
@@ -56,12 +71,7 @@ Module m_Functions
     ''' </summary>
     Public Function m_ВзятьСловари() As Boolean
         Try
-            For Each nameTable In {"Словарь_Субъектов", "Словарь_Лесничеств", "Словарь_УчастковыхЛесничеств", "Словарь_Периодов", "Словарь_Годов"}
-                If ds.Tables.Contains(nameTable) Then ds.Tables.Remove(nameTable)
-                Dim dt As DataTable = m_ВзятьТаблицу("SELECT * FROM " & nameTable & ";")
-                dt.TableName = nameTable
-                ds.Tables.Add(dt)
-            Next
+            m_ТаблицыВНабор(ds, "Словарь_Субъектов", "Словарь_Лесничеств", "Словарь_УчастковыхЛесничеств", "Словарь_Периодов", "Словарь_Годов")
             Return True
         Catch ex As Exception
             Return False
@@ -276,11 +286,7 @@ Module m_Functions
     ''' </summary>
     Public Sub СоздатьПересФайл(ByVal nameSub As String, ByVal nameLes As String, ByVal namePeriod As String)
         Dim dsExport As New DataSet("Данные_18ГЛР")
-        For Each nameTable In {"Данные_18ГЛР_1_ПлощадьЛесничеств", "Данные_18ГЛР_2_ОбъектыЛУ"}
-            Dim dt As DataTable = m_ВзятьТаблицу("SELECT * FROM " & nameTable & ";")
-            dt.TableName = nameTable
-            dsExport.Tables.Add(dt)
-        Next
+        m_ТаблицыВНабор(dsExport, "Данные_18ГЛР_1_ПлощадьЛесничеств", "Данные_18ГЛР_2_ОбъектыЛУ")
         dsExport.WriteXml(fileEmptyData, XmlWriteMode.WriteSchema)
         Dim fileZip As String = Application.StartupPath & "\АрхивыДляПересылки\18-ГЛР_" & nameSub & "_" & nameLes & "_" & namePeriod & ".zip"
         If File.Exists(fileZip) Then File.Delete(fileZip)
