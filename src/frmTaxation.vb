@@ -255,7 +255,7 @@ Public Class frmTaxation
                 ' Reloading rebuilds the grid, so the row at Indx may now be a different plot or
                 ' may not exist. If 5 rows are visible and the last one (index 4) is deleted, 4
                 ' rows remain and row 3 is selected.
-                m_ДаннВТаблицу()
+                If Not m_ДаннВТаблицу() Then Throw New MyException("Ошибки в данных! Попробуйте очистить бд и снова ввести информацию")
                 newRowsCount = dtGrid.Rows.GetRowCount(DataGridViewElementStates.Visible)
                 If newRowsCount <> 0 Then
                     If Indx + 1 < newRowsCount Then

@@ -96,9 +96,10 @@ Public Class frmГлавная
     Private Sub btn_ВыходныеДокументы_Click(sender As Object, e As EventArgs) Handles btn_ВыходныеДокументы.Click
         'Контроль
         Dim strResult As String = m_ЗаполнитьКонтроль(True)
-        ' A control failure stops report output before any file is written.
+        ' A control failure is shown and stops report output before any file is written.
         If strResult <> "" Then
-            Throw New MyException(strResult)
+            MsgBox(strResult, MsgBoxStyle.Exclamation, "Ошибки")
+            Exit Sub
         End If
         'Выходные документы
         If codeLes = "00" Then

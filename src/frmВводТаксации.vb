@@ -48,7 +48,7 @@ Public Class frmВводТаксации
 
     Private Sub frmВводТаксации_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed
         ' Список изученности обновляется и показывается снова
-        GlobalVariables.frmTax_.m_ДаннВТаблицу()
+        If Not GlobalVariables.frmTax_.m_ДаннВТаблицу() Then MsgBox("Ошибки в данных! Попробуйте очистить бд и снова ввести информацию", MsgBoxStyle.Exclamation, "Ошибка")
         GlobalVariables.frmTax_.Show()
     End Sub
 End Class

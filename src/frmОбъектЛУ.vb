@@ -86,7 +86,7 @@ Public Class frmОбъектЛУ
     Private Sub frmОбъектЛУ_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed
         ' Список обновляется и показывается снова
         Dim frmList As frmTaxation = If(parent1_, GlobalVariables.frmTax_)
-        frmList.m_ДаннВТаблицу()
+        If Not frmList.m_ДаннВТаблицу() Then MsgBox("Ошибки в данных! Попробуйте очистить бд и снова ввести информацию", MsgBoxStyle.Exclamation, "Ошибка")
         frmList.Show()
     End Sub
 End Class

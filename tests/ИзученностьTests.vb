@@ -112,17 +112,7 @@ Public Class ИзученностьTests
         Настройки("29", "00")
         Dim list = Список()
         list.dtGrid.Rows(1).Selected = True
-        ' Окно подтверждения модально: таймер тикает внутри его цикла и нажимает "Yes" (или "OK" сообщения об ошибке, чтобы тест не завис)
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   For Each btn In Application.OpenForms.Cast(Of Form).SelectMany(Function(f) f.Controls.OfType(Of Button)).Where(Function(b) {"Yes", "OK"}.Contains(b.Text)).ToList
-                                       timer.Stop()
-                                       btn.PerformClick()
-                                   Next
-                               End Sub
-        timer.Start()
-        Кнопка(Of frmTaxation)(list, 1, "btnDelete")
-        timer.Dispose()
+        Assert.Equal({"Вы уверены, что хотите удалить этот объект?"}, Ответить(Sub() Кнопка(Of frmTaxation)(list, 1, "btnDelete")))
         Assert.Equal({"1", "3"}, Запрос("SELECT ЛеснойУчасток FROM Данные_18ГЛР_2_ОбъектыЛУ ORDER BY ЛеснойУчасток").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.Equal({"1", "3"}, list.dtGrid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ЛеснойУчасток").Value))
         list.Close()

@@ -51,8 +51,7 @@ Public Class ОтчётыTests
     Public Sub КонтрольНеПройден_сообщение_иОтчётыНеПишутся()
         Настройки("29", "00")
         Запрос("DELETE FROM Данные_18ГЛР_1_ПлощадьЛесничеств WHERE КодЛесничества='02'")
-        Dim ex = Assert.Throws(Of MyException)(Sub() ЭкспортВExcel())
-        Assert.Contains("Вельское лесничество", ex.Message)
+        Assert.Contains("Вельское лесничество", Ответить(AddressOf ЭкспортВExcel).Single)
         Assert.False(Directory.Exists(folder) AndAlso Directory.GetFiles(folder).Any)
     End Sub
 End Class

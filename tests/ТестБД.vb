@@ -39,6 +39,26 @@ Module ТестБД
         Return dt
     End Function
 
+    ''' <summary>Выполнить действие, нажимая в его окнах сообщений "Yes" или "OK"; возвращает тексты сообщений</summary>
+    Public Function Ответить(action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        ' Окно сообщения модально: таймер тикает внутри его цикла
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType.Name = "MessageBoxForm").ToList
+                                       texts.Add(box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                       box.Controls.OfType(Of Button).First(Function(b) {"Yes", "OK"}.Contains(b.Text)).PerformClick()
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return texts
+    End Function
+
     Public Sub Объект(cdLes As String, cdUcLes As String, lesUc As String, area As Object, Optional codeSub As String = "29")
         Запрос("INSERT INTO Данные_18ГЛР_2_ОбъектыЛУ VALUES (?, ?, ?, ?, 0, 2020, '2021-03-01 00:00:00', ?)", codeSub, cdLes, cdUcLes, lesUc, area)
     End Sub

@@ -2,7 +2,7 @@ Namespace My
 
     Partial Friend Class MyApplication
 
-        ' Исключение, не обработанное в обработчике кнопки (например MyException контроля),
+        ' Исключение, не обработанное в обработчике кнопки,
         ' показывается сообщением, и программа продолжает работу.
         Private Sub MyApplication_UnhandledException(sender As Object, e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
             MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation, "Ошибки")
