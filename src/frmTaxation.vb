@@ -96,8 +96,8 @@ Public Class frmTaxation
                         Параметры.ds.Tables.Remove("Таксация")
                     End If
 
-                    Using OleDbDataAdapter = New OleDbDataAdapter(strQueryMain, conn)
-                        OleDbDataAdapter.Fill(Параметры.ds, "Таксация")
+                    Using adapter = New OleDbDataAdapter(strQueryMain, conn)
+                        adapter.Fill(Параметры.ds, "Таксация")
                     End Using
 
                     conn.Close()
@@ -133,12 +133,12 @@ Public Class frmTaxation
             Dim objBtnColumn As New DataGridViewButtonColumn
             ' Key is the button caption and Value the column name; CellContentClick tells the
             ' buttons apart by these names.
-            For Each objBtnColumn1 As KeyValuePair(Of String, String) In New Dictionary(Of String, String) From {{"Площадь", "btnAdd"},
+            For Each textAndName As KeyValuePair(Of String, String) In New Dictionary(Of String, String) From {{"Площадь", "btnAdd"},
                                                                                                             {"Изменить дату", "btnEdit"},
                                                                                                             {"X", "btnDelete"}}
                 objBtnColumn = New DataGridViewButtonColumn With {
-                    .Text = objBtnColumn1.Key,
-                    .Name = objBtnColumn1.Value,
+                    .Text = textAndName.Key,
+                    .Name = textAndName.Value,
                     .HeaderText = "",
                     .UseColumnTextForButtonValue = True
                 }
@@ -195,10 +195,10 @@ Public Class frmTaxation
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
         Параметры.nameSub = frmГлавная.cmbox_Субъект.Text.ToString
         Параметры.nameLes = cmbox_Лесничество.Text.ToString
-        Dim newAUK As New frmОбъектЛУ()
-        newAUK.modeЛУ = "new"
+        Dim frmNew As New frmОбъектЛУ()
+        frmNew.modeЛУ = "new"
 
-        newAUK.Show()
+        frmNew.Show()
         Me.Hide()
     End Sub
 
@@ -277,7 +277,7 @@ Public Class frmTaxation
 
     End Sub
 
-    Private Sub dtGrid_UserDeletedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dtGrid.UserDeletingRow
+    Private Sub dtGrid_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dtGrid.UserDeletingRow
         If MsgBox("Вы уверены, что хотите удалить эти данные?", MsgBoxStyle.YesNo, "Удаление данных") = vbNo Then
             e.Cancel = True
         End If
@@ -296,21 +296,21 @@ Public Class frmTaxation
                 Параметры.cdLes_Tools = cmb_Лесничество.ComboBox.SelectedItem(1).ToString
                 If dtGrid.Columns(e.ColumnIndex).Name = "btnEdit" Then
                     ' Редактирование данных по объекту ЛУ
-                    Dim newfrmAUK As New frmОбъектЛУ()
-                    newfrmAUK.modeЛУ = "edit"
-                    newfrmAUK.cdUhLesn = dtGrid.Rows(e.RowIndex).Cells("КодУчЛесничества").Value
-                    newfrmAUK.cdЛесничества = dtGrid.Rows(e.RowIndex).Cells("КодЛесничества").Value
-                    newfrmAUK.LesUc = dtGrid.Rows(e.RowIndex).Cells("ЛеснойУчасток").Value
+                    Dim frmEdit As New frmОбъектЛУ()
+                    frmEdit.modeЛУ = "edit"
+                    frmEdit.cdUhLesn = dtGrid.Rows(e.RowIndex).Cells("КодУчЛесничества").Value
+                    frmEdit.cdЛесничества = dtGrid.Rows(e.RowIndex).Cells("КодЛесничества").Value
+                    frmEdit.LesUc = dtGrid.Rows(e.RowIndex).Cells("ЛеснойУчасток").Value
                     ' The survey year becomes the first of January, so year 2015 gives
                     ' "01/01/2015". Day and month are both 1, so either day-month order of the
                     ' current culture parses it the same way.
-                    newfrmAUK.Dat_1 = CDate("01/01/" & dtGrid.Rows(e.RowIndex).Cells("ГодТаксации").Value)
+                    frmEdit.ДатаТаксации = CDate("01/01/" & dtGrid.Rows(e.RowIndex).Cells("ГодТаксации").Value)
                     ' An empty documentation date makes CDate throw; the Catch below only shows a
                     ' message, and no form opens.
-                    newfrmAUK.Dat_2 = CDate(dtGrid.Rows(e.RowIndex).Cells("ДатаДокументации").Value)
-                    newfrmAUK.PrUcLes = CBool(dtGrid.Rows(e.RowIndex).Cells("ПризнакЛесногоУчастка").Value)
-                    newfrmAUK.parent1_ = Me
-                    newfrmAUK.Show()
+                    frmEdit.ДатаДокументации = CDate(dtGrid.Rows(e.RowIndex).Cells("ДатаДокументации").Value)
+                    frmEdit.PrUcLes = CBool(dtGrid.Rows(e.RowIndex).Cells("ПризнакЛесногоУчастка").Value)
+                    frmEdit.parent_ = Me
+                    frmEdit.Show()
                     Me.Hide()
                 ElseIf dtGrid.Columns(e.ColumnIndex).Name = "btnAdd" Then
                     ' Добавление площади
@@ -343,7 +343,7 @@ Public Class frmTaxation
     ''' This event also fires when Load or a reload sets SelectedValue, so the filter is applied
     ''' again then.
     ''' </summary>
-    Private Sub ToolStripComboBoxLes_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Лесничество.SelectedIndexChanged
+    Private Sub cmb_Лесничество_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_Лесничество.SelectedIndexChanged
         ' Добавляем фильтр
         m_Фильтры()
     End Sub

@@ -158,7 +158,7 @@ Public Class frmГлавная
     End Sub
     Private Sub btn_Экспорт_Click(sender As Object, e As EventArgs) Handles btn_Экспорт.Click
         ' This runs before the data check, so the check sees the data as this call left it.
-        n_УдалитьНулеваяПлощадь()
+        m_УдалитьНулеваяПлощадь()
         ' The folder must exist before the archive is written and before Explorer is opened on it.
         If Not Directory.Exists(Application.StartupPath & "\АрхивыДляПересылки") Then Directory.CreateDirectory(Application.StartupPath & "\АрхивыДляПересылки")
         'Проверка на пустую базу данных
@@ -200,12 +200,12 @@ Public Class frmГлавная
         End Try
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btn_OpenFolderDocuments.Click
+    Private Sub btn_OpenFolderDocuments_Click(sender As Object, e As EventArgs) Handles btn_OpenFolderDocuments.Click
         Dim strResult As String = m_OpenFolder(sender.Tag)
         If strResult <> "" Then MsgBox(strResult, MsgBoxStyle.Exclamation, "Ошибки")
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btn_SqrLesn.Click
+    Private Sub btn_SqrLesn_Click(sender As Object, e As EventArgs) Handles btn_SqrLesn.Click
         Cursor.Current = Cursors.WaitCursor
         nameSub = cmbox_Субъект.Text.ToString
         nameLes = cmbox_Лесничество.Text.ToString

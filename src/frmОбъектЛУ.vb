@@ -8,10 +8,10 @@ Public Class frmОбъектЛУ
     Public Property LesUc As String = ""
     Public Property PrUcLes As Boolean = False
     ' Год таксации (1 января года) и дата документации
-    Public Property Dat_1 As Date = Today
-    Public Property Dat_2 As Date = Today
+    Public Property ДатаТаксации As Date = Today
+    Public Property ДатаДокументации As Date = Today
     ' Список изученности, к которому вернуться
-    Public Property parent1_ As frmTaxation
+    Public Property parent_ As frmTaxation
 
     Private Sub frmОбъектЛУ_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.Text = Параметры.appProject & Параметры.Version & " - Объект ЛУ"
@@ -34,8 +34,8 @@ Public Class frmОбъектЛУ
         cmbox_УчЛесничество.Enabled = Not edit
         txt_ЛеснойУчасток.ReadOnly = edit
         chk_Признак.Enabled = Not edit
-        dtp_ГодТаксации.Value = Dat_1
-        dtp_ДатаДокументации.Value = Dat_2
+        dtp_ГодТаксации.Value = ДатаТаксации
+        dtp_ДатаДокументации.Value = ДатаДокументации
     End Sub
 
     Private Sub cmbox_Лесничество_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbox_Лесничество.SelectedIndexChanged
@@ -85,7 +85,7 @@ Public Class frmОбъектЛУ
 
     Private Sub frmОбъектЛУ_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed
         ' Список обновляется и показывается снова
-        Dim frmList As frmTaxation = If(parent1_, GlobalVariables.frmTax_)
+        Dim frmList As frmTaxation = If(parent_, GlobalVariables.frmTax_)
         If Not frmList.m_ДаннВТаблицу() Then MsgBox("Ошибки в данных! Попробуйте очистить бд и снова ввести информацию", MsgBoxStyle.Exclamation, "Ошибка")
         frmList.Show()
     End Sub
