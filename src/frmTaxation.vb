@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 
 Public Class frmTaxation
-    Private modeForm_ As String
+    Private modeForm_ As Integer
 
     Public Property modeForm() As Integer
         Get
@@ -63,7 +63,6 @@ Public Class frmTaxation
     ''' </summary>
     ''' <returns></returns>
     Public Function m_ДаннВТаблицу() As Boolean
-        Dim dic_noDirectValue As New Dictionary(Of String, Integer)
         Try
             'sDataHeader  -  Список заголовков колонок
             ' КодСубъектаРФ;КодЛесничества;КодУчЛесничества;Наим. лесничества;НаимЛесничества;Номер лесного участка;Признак;ГодТакса;Дат доку лесо устр док
@@ -72,11 +71,9 @@ Public Class frmTaxation
             ' button columns, 13 entries in all. A query field added without a header here throws
             ' in the loop below, and the function returns False.
             Dim sDataHeader As New List(Of String)({"КодСубъектаРФ", "КодЛесничества", "КодУчЛесничества", "Наименование лесничества", "Наименование участкового лесничества", "Номер лесного участка", "Признак", "Год таксации", "Дата введения в действие лесоустроительной документации", "Площадь, га", "", "", ""})
-            Dim strQueryMain As String = ""
-
             ' Inner joins list only plots whose forestry and sub-forestry codes are found in both
             ' dictionaries.
-            strQueryMain = "SELECT D18_2.КодСубъектаРФ, D18_2.КодЛесничества, D18_2.КодУчЛесничества, Sl_L.НаименованиеЛесничества, " &
+            Dim strQueryMain As String = "SELECT D18_2.КодСубъектаРФ, D18_2.КодЛесничества, D18_2.КодУчЛесничества, Sl_L.НаименованиеЛесничества, " &
                         "Sl_UL.НаименованиеУчЛесничества, D18_2.ЛеснойУчасток, D18_2.ПризнакЛесногоУчастка, D18_2.ГодТаксации, " &
                         "D18_2.ДатаДокументации, D18_2.Площадь " &
                         "FROM (Данные_18ГЛР_2_ОбъектыЛУ AS D18_2 INNER JOIN " &
@@ -130,7 +127,7 @@ Public Class frmTaxation
             dtGrid.Columns("ДатаДокументации").Width = 120
 
             ' Добавление столбцов для ввода площади
-            Dim objBtnColumn As New DataGridViewButtonColumn
+            Dim objBtnColumn As DataGridViewButtonColumn
             ' Key is the button caption and Value the column name; CellContentClick tells the
             ' buttons apart by these names.
             For Each textAndName As KeyValuePair(Of String, String) In New Dictionary(Of String, String) From {{"Площадь", "btnAdd"},
@@ -145,13 +142,10 @@ Public Class frmTaxation
 
                 dtGrid.Columns.Add(objBtnColumn)
                 If objBtnColumn.Name = "btnDelete" Then objBtnColumn.Width = 30
-                objBtnColumn.UseColumnTextForButtonValue = True
             Next
 
-            Dim ind As Integer = 0
-
             'Русифицируем заголовки в таблице, а не столбцах + делаем не видимыми столбцы с кодами 
-            For ind = 0 To dtGrid.ColumnCount - 1
+            For ind As Integer = 0 To dtGrid.ColumnCount - 1
                 If arrNotShowCol.Contains(dtGrid.Columns(ind).Name) Then dtGrid.Columns(ind).Visible = False
                 dtGrid.Columns(ind).HeaderText = sDataHeader(ind)
             Next
@@ -193,8 +187,8 @@ Public Class frmTaxation
 
     Private Sub ToolStripButton_Add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Add.Click
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
-        Параметры.nameSub = frmГлавная.cmbox_Субъект.Text.ToString
-        Параметры.nameLes = cmbox_Лесничество.Text.ToString
+        Параметры.nameSub = frmГлавная.cmbox_Субъект.Text
+        Параметры.nameLes = cmbox_Лесничество.Text
         Dim frmNew As New frmОбъектЛУ()
         frmNew.modeЛУ = "new"
 
@@ -208,21 +202,17 @@ Public Class frmTaxation
 
     Private Sub m_УдалитьЗапись(ByVal Indx As Integer)
         Try
-            Dim selRowInd As Integer = 0
-            Dim selRowInd_new As Integer = 0
             Dim newRowsCount As Integer = 0
             If dtGrid.SelectedRows.Count = 0 Then
                 MsgBox("Вы не выбрали строку для удаления!", MsgBoxStyle.Information, "Удаление")
             Else
 
-                If dtGrid.SelectedRows.Count > 0 Then selRowInd = dtGrid.SelectedCells(0).RowIndex
                 If MsgBox("Вы уверены, что хотите удалить этот объект?", MsgBoxStyle.YesNo, "Удаление записи") = vbNo Then
                     Return
                 End If
 
                 Dim codeLes As String = dtGrid.Rows(Indx).Cells("КодЛесничества").Value.ToString
                 Dim leshUc As String = dtGrid.Rows(Indx).Cells("ЛеснойУчасток").Value.ToString
-                Dim prUc As String = dtGrid.Rows(Indx).Cells("ПризнакЛесногоУчастка").Value.ToString
                 Dim codeUcLes As String = dtGrid.Rows(Indx).Cells("КодУчЛесничества").Value.ToString
 
                 Параметры.cdLes_Tools = cmb_Лесничество.ComboBox.SelectedItem(1).ToString

@@ -43,9 +43,9 @@ Public Class frmГлавная
 
             m_ВзятьКоэффициенты()
         Catch ex As MyException
-            MsgBox("Ошибка: " & ex.Message.ToString)
+            MsgBox("Ошибка: " & ex.Message)
         Catch ex As Exception
-            MsgBox("Ошибка: " & ex.Message.ToString)
+            MsgBox("Ошибка: " & ex.Message)
         End Try
     End Sub
 
@@ -83,8 +83,8 @@ Public Class frmГлавная
     Private Sub btn_Договоры_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Договоры.Click
         Cursor.Current = Cursors.WaitCursor
         ' The names are stored before the child form is created.
-        nameSub = cmbox_Субъект.Text.ToString
-        nameLes = cmbox_Лесничество.Text.ToString
+        nameSub = cmbox_Субъект.Text
+        nameLes = cmbox_Лесничество.Text
         m_ПочиститьОбновить("")
 
         frmAuk_ = New frmАукционы
@@ -163,7 +163,7 @@ Public Class frmГлавная
         If Not Directory.Exists(Application.StartupPath & "\АрхивыДляПересылки") Then Directory.CreateDirectory(Application.StartupPath & "\АрхивыДляПересылки")
         'Проверка на пустую базу данных
         If m_ПроверкаНаДанные() Then
-            СоздатьПересФайл(cmbox_Субъект.Text.ToString, cmbox_Лесничество.Text.ToString, cmbox_ПериодR.Text.ToString)
+            СоздатьПересФайл(cmbox_Субъект.Text, cmbox_Лесничество.Text, cmbox_ПериодR.Text)
             'Удаляем файл с пустыми базами данных
             If File.Exists(fileEmptyData) Then File.Delete(fileEmptyData)
             'Открываем проводник
@@ -207,8 +207,8 @@ Public Class frmГлавная
 
     Private Sub btn_SqrLesn_Click(sender As Object, e As EventArgs) Handles btn_SqrLesn.Click
         Cursor.Current = Cursors.WaitCursor
-        nameSub = cmbox_Субъект.Text.ToString
-        nameLes = cmbox_Лесничество.Text.ToString
+        nameSub = cmbox_Субъект.Text
+        nameLes = cmbox_Лесничество.Text
         frmSqr_ = New frmSqrLesn
         frmSqr_.Show()
         Me.Hide()          'Сделать невидимой
@@ -216,8 +216,8 @@ Public Class frmГлавная
 
     Private Sub btn_Tacs_Click(sender As Object, e As EventArgs) Handles btn_Tacs.Click
         Cursor.Current = Cursors.WaitCursor
-        nameSub = cmbox_Субъект.Text.ToString
-        nameLes = cmbox_Лесничество.Text.ToString
+        nameSub = cmbox_Субъект.Text
+        nameLes = cmbox_Лесничество.Text
         frmTax_ = New frmTaxation
         frmTax_.Show()
         Me.Hide()          'Сделать невидимой
